@@ -42,6 +42,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=HanumaanJyotish;User ID=hanumaan;Password=hanumaan;Encrypt=False")> _
+        Public ReadOnly Property HanumaanJyotishConnectionString() As String
+            Get
+                Return CType(Me("HanumaanJyotishConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
