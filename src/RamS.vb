@@ -1,0 +1,7 @@
+''' <summary>
+''' Ram Shalaka chart, shown from Mdi's File menu and closed by cls, the Exit button and the Hanuman
+''' screens.
+''' </summary>
+Public Class RamS
+
+End Class
