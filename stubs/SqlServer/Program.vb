@@ -49,24 +49,29 @@ Module Program
                     Dim message = Tds.ReadMessage(stream, type)
                     If message Is Nothing Then Exit Do
                     Dim reply As New Tds.Writer()
-                    Select Case type
-                        Case Tds.PreLogin
-                            reply.PreLoginResponse()
-                        Case Tds.Login7
-                            reply.LoginResponse()
-                        Case Tds.SqlBatch
-                            Dim sql = Text.Encoding.Unicode.GetString(message, Tds.HeadersLength(message), message.Length - Tds.HeadersLength(message))
-                            Execute(reply, sql, New List(Of SqliteParameter), False)
-                        Case Tds.Rpc
-                            Dim sql As String = Nothing
-                            Dim parameters = Tds.ReadRpc(message, sql)
-                            Execute(reply, sql, parameters, True)
-                        Case Tds.Attention
-                            reply.Done(Tds.DoneToken, Tds.DoneAttn, 0)
-                        Case Else
-                            reply.Error("Unsupported TDS message type " & type)
-                            reply.Done(Tds.DoneToken, Tds.DoneError, 0)
-                    End Select
+                    Try
+                        Select Case type
+                            Case Tds.PreLogin
+                                reply.PreLoginResponse()
+                            Case Tds.Login7
+                                reply.LoginResponse()
+                            Case Tds.SqlBatch
+                                Dim sql = Text.Encoding.Unicode.GetString(message, Tds.HeadersLength(message), message.Length - Tds.HeadersLength(message))
+                                Execute(reply, sql, New List(Of SqliteParameter), False)
+                            Case Tds.Rpc
+                                Dim sql As String = Nothing
+                                Dim parameters = Tds.ReadRpc(message, sql)
+                                Execute(reply, sql, parameters, True)
+                            Case Tds.Attention
+                                reply.Done(Tds.DoneToken, Tds.DoneAttn, 0)
+                            Case Else
+                                Throw New NotSupportedException("Unsupported TDS message type " & type)
+                        End Select
+                    Catch ex As NotSupportedException
+                        reply = New Tds.Writer()
+                        reply.Error(ex.Message)
+                        reply.Done(Tds.DoneToken, Tds.DoneError, 0)
+                    End Try
                     reply.Send(stream)
                 Loop
             Catch ex As IO.IOException
@@ -97,7 +102,9 @@ Module Program
                     End Using
                 End Using
             End SyncLock
-        Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is OverflowException
+        Catch ex As Exception
+            ' What the failed batch wrote so far is dropped; the client gets the error alone.
+            reply.Clear()
             reply.Error(ex.Message)
             status = Tds.DoneError
         End Try

@@ -134,6 +134,10 @@ Module Tds
         ReadOnly Buffer As New IO.MemoryStream()
         ReadOnly W As New IO.BinaryWriter(Buffer)
 
+        Sub Clear()
+            Buffer.SetLength(0)
+        End Sub
+
         Sub PreLoginResponse()
             ' Options VERSION, ENCRYPTION (2: not supported) and MARS (0: off), then the terminator.
             W.Write(New Byte() {0, 0, 16, 0, 6, 1, 0, 22, 0, 1, 4, 0, 23, 0, 1, &HFF})

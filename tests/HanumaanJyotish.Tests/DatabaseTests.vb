@@ -1,5 +1,3 @@
-Imports Hanumaan_Jyotish
-
 Public Class DatabaseTests
     Inherits ProgramTest
 
