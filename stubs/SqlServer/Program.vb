@@ -56,7 +56,8 @@ Module Program
                             Case Tds.Login7
                                 reply.LoginResponse()
                             Case Tds.SqlBatch
-                                Dim sql = Text.Encoding.Unicode.GetString(message, Tds.HeadersLength(message), message.Length - Tds.HeadersLength(message))
+                                Dim headers = Tds.HeadersLength(message)
+                                Dim sql = Text.Encoding.Unicode.GetString(message, headers, message.Length - headers)
                                 Execute(reply, sql, New List(Of SqliteParameter), False)
                             Case Tds.Rpc
                                 Dim sql As String = Nothing
@@ -68,7 +69,7 @@ Module Program
                                 Throw New NotSupportedException("Unsupported TDS message type " & type)
                         End Select
                     Catch ex As NotSupportedException
-                        reply = New Tds.Writer()
+                        reply.Clear()
                         reply.Error(ex.Message)
                         reply.Done(Tds.DoneToken, Tds.DoneError, 0)
                     End Try
