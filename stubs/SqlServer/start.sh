@@ -1,13 +1,13 @@
 #!/usr/bin/env bash
 # Builds the SQL Server stand-in and starts it in the background on 127.0.0.1:1433 with the SQL
-# scripts given, waits until it accepts connections and prints its process ID.
+# scripts given, waits until it reports that it listens and prints its process ID.
 set -euo pipefail
 here="$(cd "$(dirname "$0")" && pwd)"
 dotnet build "$here/SqlServer.vbproj" -o "$here/bin/run" >&2
 dotnet "$here/bin/run/SqlServer.dll" "$@" > "$here/bin/run/stand-in.log" 2>&1 &
 pid=$!
 for _ in $(seq 150); do
-  if (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then echo "$pid"; exit 0; fi
+  if grep -q "^SQL Server stand-in listening" "$here/bin/run/stand-in.log"; then echo "$pid"; exit 0; fi
   kill -0 "$pid" 2>/dev/null || break
   sleep 0.2
 done
