@@ -4,6 +4,7 @@
 set -euo pipefail
 here="$(cd "$(dirname "$0")" && pwd)"
 dotnet build "$here/SqlServer.vbproj" -o "$here/bin/run" >&2
+: > "$here/bin/run/stand-in.log"
 dotnet "$here/bin/run/SqlServer.dll" "$@" > "$here/bin/run/stand-in.log" 2>&1 &
 pid=$!
 for _ in $(seq 150); do
