@@ -50,7 +50,7 @@ Public Class H_S_1
     ''' Sets up the screen: other forms are closed, cursor confinement and the fade-in timer start,
     ''' and the instructions are shown on the main window.
     ''' </summary>
-    Private Sub H_C_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub H_S_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             MainForm.Close()
             KsnS.Close()
@@ -95,7 +95,7 @@ Public Class H_S_1
     ''' Undoes what Load set up on the main window, so later screens start with blank labels and a
     ''' free cursor.
     ''' </summary>
-    Private Sub H_C_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub H_S_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Timer1 is stopped before the clip is cleared, so no later tick confines the cursor
             ' to a form that is gone.

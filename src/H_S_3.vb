@@ -24,7 +24,7 @@ Public Class H_S_3
         End Try
     End Sub
 
-    Private Sub H_S_2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub H_S_3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Closes the other screens so only this one shows over the main window.
             MainForm.Close()
@@ -52,7 +52,7 @@ Public Class H_S_3
         End Try
     End Sub
 
-    Private Sub H_S_2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub H_S_3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             Me.Timer1.Enabled = False
             ' Releases the clip, otherwise the cursor would stay confined to where this form was.

@@ -47,7 +47,7 @@ Public Class H_S_5
     ''' Runs once before the chart is first shown. The form starts at Opacity 0, so it stays
     ''' invisible until Timer3 ticks.
     ''' </summary>
-    Private Sub H_S_2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub H_S_5_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
         Try
             ' These windows close before the chart appears, so none of them stays open beside it
@@ -89,7 +89,7 @@ Public Class H_S_5
     ''' <summary>
     ''' Clears the text this chart left on Mdi, so the next view starts with empty labels.
     ''' </summary>
-    Private Sub H_S_2_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub H_S_5_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Timer1 is stopped first, so no later tick can confine the pointer again after it is
             ' released.
