@@ -5,7 +5,6 @@
 ''' find a cell by name rather than by position.
 ''' </summary>
 Public Class H_S_1
-    Dim i As Integer
     ''' <summary>
     ''' The form has no border and so no title-bar close box; Button50 is the on-screen way out, and
     ''' its "&amp;x" text also makes Alt+X click it.

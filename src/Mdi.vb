@@ -5,8 +5,6 @@ Imports System.Data.SqlClient
 ''' three labels from one ShlokDtl row.
 ''' </summary>
 Public Class Mdi
-    Dim k As Integer = 1
-    Dim m As Integer = 1
     ''' <summary>
     ''' Picks fonts and splitter positions once, at load, from the form width. A width above 900
     ''' gets the larger set; 900 or less gets the smaller set.
