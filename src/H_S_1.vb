@@ -26,15 +26,12 @@ Public Class H_S_1
             ' While the main window is minimized the cursor is freed; otherwise the user could not
             ' reach the taskbar to restore it.
             If Mdi.WindowState <> FormWindowState.Minimized Then
-                Dim myRectangle As Rectangle
                 With Me
                     ' Location is in screen coordinates for this top-level form, and with no
                     ' border the size is the 335x350 client area. At (500,300), for example, the
                     ' cursor is held within x 500 to 835 and y 300 to 650.
-                    myRectangle = _
-                        New Rectangle(.Location.X, .Location.Y, .Size.Width, .Size.Height)
+                    Cursor.Clip = New Rectangle(.Location.X, .Location.Y, .Size.Width, .Size.Height)
                 End With
-                Cursor.Clip = myRectangle
             Else
                 ' An empty rectangle removes the clip entirely; it does not shrink the cursor area
                 ' to nothing.

@@ -27,11 +27,9 @@ Public Class H_S_2
             If Mdi.WindowState <> FormWindowState.Minimized Then
                 ' Cursor.Clip takes screen coordinates, so this relies on Location being measured
                 ' on the screen.
-                Dim rect As New Rectangle(Me.Location.X, Me.Location.Y, Me.Size.Width, Me.Size.Height)
-                Cursor.Clip = rect
+                Cursor.Clip = New Rectangle(Me.Location.X, Me.Location.Y, Me.Size.Width, Me.Size.Height)
             Else
-                Dim rect As New Rectangle(0, 0, 0, 0)
-                Cursor.Clip = rect
+                Cursor.Clip = New Rectangle(0, 0, 0, 0)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
