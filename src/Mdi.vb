@@ -14,16 +14,16 @@ Public Class Mdi
         If Me.Size.Width > 900 Then
             ' Only the wide layout sets the verse in bold. Both branches replace the designer's
             ' centred verse alignment with top-left.
-            LShlok.Font = New Font("FS Hindi", 14.5!, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
-            Label1.Font = New Font("FS Hindi", 17.5!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            LShlok.Font = New Font("FS Hindi", 14.5!, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, 0)
+            Label1.Font = New Font("FS Hindi", 17.5!, FontStyle.Regular, GraphicsUnit.Point, 0)
             ' These splitter distances are fixed pixel values chosen to go with this branch's font
             ' sizes, so change them together.
             Me.SplitContainer4.SplitterDistance = 361
             Me.SplitContainer2.SplitterDistance = 343
             LShlok.TextAlign = ContentAlignment.TopLeft
         Else
-            LShlok.Font = New Font("FS Hindi", 11.8!, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
-            Label1.Font = New Font("FS Hindi", 14.5!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            LShlok.Font = New Font("FS Hindi", 11.8!, FontStyle.Italic, GraphicsUnit.Point, 0)
+            Label1.Font = New Font("FS Hindi", 14.5!, FontStyle.Regular, GraphicsUnit.Point, 0)
             ' The narrow-layout splitter values pair with the smaller fonts above.
             Me.SplitContainer4.SplitterDistance = 253
             Me.SplitContainer2.SplitterDistance = 289

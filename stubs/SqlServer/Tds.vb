@@ -98,7 +98,7 @@ Module Tds
                 Dim size = r.ReadByte()
                 If size = 0 Then Return Nothing
                 Dim bytes = r.ReadBytes(size)
-                If type = FltN Then Return If(size = 4, CDbl(BitConverter.ToSingle(bytes, 0)), BitConverter.ToDouble(bytes, 0))
+                If type = FltN Then Return If(size = 4, BitConverter.ToSingle(bytes, 0), BitConverter.ToDouble(bytes, 0))
                 Select Case size
                     Case 1 : Return CLng(bytes(0))
                     Case 2 : Return CLng(BitConverter.ToInt16(bytes, 0))

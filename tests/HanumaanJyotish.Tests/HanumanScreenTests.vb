@@ -13,7 +13,7 @@ Public Class HanumanScreenTests
         Execute("DELETE FROM H_S_1 WHERE HS = @p0 AND ID = @p1", screenNumber, id)
         Execute("INSERT INTO H_S_1 (HS, ID, Ans) VALUES (@p0, @p1, @p2)", screenNumber, id, answer)
 
-        CType(Mdi.JhGuqekuPØToolStripMenuItem.DropDownItems("PØ" & screenNumber & "ToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        Mdi.JhGuqekuPØToolStripMenuItem.DropDownItems("PØ" & screenNumber & "ToolStripMenuItem").PerformClick()
         Dim screen = Application.OpenForms("H_S_" & screenNumber)
         Assert.True(screen.Visible)
         Assert.True(Mdi.lblExt.Visible)
